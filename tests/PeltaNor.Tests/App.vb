@@ -15,6 +15,11 @@ Friend Module App
 
     ''' <summary>Starts the main window anew, with an empty database but for the administrator, and logs in.</summary>
     Public Sub StartAs(username As String, password As String, Optional resetData As Boolean = True)
+        Start(Sub(f) Login(f, username, password), resetData)
+    End Sub
+
+    ''' <summary>Starts the main window anew, answering its login with the given handler.</summary>
+    Public Sub Start(login As Action(Of LoginForm), Optional resetData As Boolean = True)
         If Forms.MainForm.Visible Then Forms.MainForm.Close()
         MySqlHelper.OpenConnection()
         If resetData Then
@@ -24,7 +29,7 @@ Friend Module App
             Sql("DELETE FROM user WHERE iduser <> 'ADM-001'")
             Sql("UPDATE user SET password = @p0 WHERE iduser = 'ADM-001'", AES_Encrypt(AdminPassword))
         End If
-        Ui.OnDialog(Of LoginForm)(Sub(f) Login(f, username, password))
+        Ui.OnDialog(login)
         Forms.MainForm.Show()
     End Sub
 
@@ -32,6 +37,17 @@ Friend Module App
         form.TxtUsername.Text = username
         form.TxtPassword.Text = password
         form.CmdLogin.PerformClick()
+    End Sub
+
+    ''' <summary>Fills the buyer's fields in CustomerForm; the age follows the birth date.</summary>
+    Public Sub FillCustomer(form As CustomerForm, name As String, birthDate As Date)
+        form.txtnama.Text = name
+        form.cbojekel.Text = "Pria"
+        form.txttempatlahir.Text = "Medan"
+        form.tanggal.Value = birthDate
+        form.txtalamat.Text = "Jl. Merdeka 1"
+        form.txttelp.Text = "0812"
+        form.txtpekerjaan.Text = "Guru"
     End Sub
 
     Public Function Child(Of T As Form)() As T

@@ -17,7 +17,7 @@ Public Module Ui
     Private _pump As Control
 
     Public Sub Run(action As Action)
-        If _pump Is Nothing Then Start()
+        If _pump Is Nothing Then StartThread()
         Dim failure As Exception = Nothing
         _pump.Invoke(Sub()
                          Try
@@ -42,7 +42,7 @@ Public Module Ui
         GetType(Control).GetMethod(eventName, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctrl, {args})
     End Sub
 
-    Private Sub Start()
+    Private Sub StartThread()
         Dim ready As New ManualResetEvent(False)
         Dim thread As New Thread(Sub()
                                      _pump = New Control()
@@ -74,7 +74,8 @@ Public Module Ui
                 Dim handler = Handlers.FirstOrDefault(Function(h) h.Key Is form.GetType())
                 If handler.Key IsNot Nothing Then
                     Handlers.Remove(handler)
-                    handler.Value.Invoke(form)
+                    ' Posted, so that this tick ends and the timer goes on answering the boxes the handler opens.
+                    _pump.BeginInvoke(Sub() handler.Value.Invoke(form))
                 End If
             End If
         Next
