@@ -121,6 +121,9 @@ Module AppHelper
                 If listControl(i).GetType Is GetType(NumericUpDown) Then
                     Dim numCtrl As NumericUpDown = listControl(i)
                     numCtrl.Value = selectedData.SubItems.Item(i).Text
+                ElseIf listControl(i).GetType Is GetType(DateTimePicker) Then
+                    Dim dateCtrl As DateTimePicker = listControl(i)
+                    dateCtrl.Value = selectedData.SubItems.Item(i).Text
                 Else
                     listControl(i).Text = selectedData.SubItems.Item(i).Text
                 End If
