@@ -60,6 +60,10 @@ Public Class KriteriaForm
     End Sub
 
 
+    Private Sub txtkunci_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtkunci.TextChanged
+        FillKriteria(True)
+    End Sub
+
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         SaveKriteria()
         FillKriteria()
