@@ -21,16 +21,19 @@ Friend Module App
     ''' <summary>Starts the main window anew, answering its login with the given handler.</summary>
     Public Sub Start(login As Action(Of LoginForm), Optional resetData As Boolean = True)
         If Forms.MainForm.Visible Then Forms.MainForm.Close()
-        MySqlHelper.OpenConnection()
-        If resetData Then
-            For Each table In {"calon_pembeli", "perumahan", "foto_rumah", "kriteria", "sub_kriteria", "spk", "rating", "hasil"}
-                Sql("DELETE FROM " & table)
-            Next
-            Sql("DELETE FROM user WHERE iduser <> 'ADM-001'")
-            Sql("UPDATE user SET password = @p0 WHERE iduser = 'ADM-001'", AES_Encrypt(AdminPassword))
-        End If
+        If resetData Then Reset()
         Ui.OnDialog(login)
         Forms.MainForm.Show()
+    End Sub
+
+    ''' <summary>Empties every table but for the administrator, whose password is set back.</summary>
+    Public Sub Reset()
+        MySqlHelper.OpenConnection()
+        For Each table In {"calon_pembeli", "perumahan", "foto_rumah", "kriteria", "sub_kriteria", "spk", "rating", "hasil"}
+            Sql("DELETE FROM " & table)
+        Next
+        Sql("DELETE FROM user WHERE iduser <> 'ADM-001'")
+        Sql("UPDATE user SET password = @p0 WHERE iduser = 'ADM-001'", AES_Encrypt(AdminPassword))
     End Sub
 
     Public Sub Login(form As LoginForm, username As String, password As String)
