@@ -46,6 +46,8 @@ Public Class CalculationForm
   End Sub
 
   Private Sub CalculateResult()
+    ' Each run starts a new list, and each row keeps its own V in its Tag, because SortResult moves rows.
+    _listV.Clear()
     Dim indexV = 0 'Loop melalui V di ListV (ada 4 V)
     For iteration As Integer = 0 To ListViewBobot.Items.Count - 1 'Loop melalui elemen2 pada listviewbobot (ada 6 Perumahan)
       Dim enumerableElements As List(Of Integer) = New List(Of Integer) 'Untuk menyimpan hasil pengurutan titem
@@ -108,6 +110,7 @@ Public Class CalculationForm
 
       createV.Formula &= (" = " & CStr(createV.Result))
       _listV.Add(createV)
+      ListViewBobot.Items(iteration).Tag = createV
       ' A row holds the ID, the name, one subitem per criterion and then Hasil. So N + 3 subitems
       ' means Hasil already exists, and a repeat calculation overwrites it at index N + 2.
       If ListViewBobot.Items(iteration).SubItems.Count < _listKriteria.Count + 3 Then
@@ -138,8 +141,8 @@ Public Class CalculationForm
         comInsert.Parameters("@idperum").Value = item.SubItems(0).Text
         comInsert.Parameters("@idrating").Value = GetRatingById(item.SubItems(0).Text)
         comInsert.Parameters("@idcalonpembeli").Value = MainForm.CurrentUserId
-        comInsert.Parameters("@rumus").Value = _listV(item.Index).Formula
-        comInsert.Parameters("@hasil").Value = _listV(item.Index).Result
+        comInsert.Parameters("@rumus").Value = CType(item.Tag, V).Formula
+        comInsert.Parameters("@hasil").Value = CType(item.Tag, V).Result
         comInsert.ExecuteNonQuery()
       Next
     End Using
@@ -272,10 +275,10 @@ Public Class CalculationForm
       If _listV.Count > ListViewBobot.SelectedItems.Item(0).Index Then
         ' The points are cleared so that points from a previously charted estate do not remain.
         ChartForm.ChartR.Series.Item(0).Points.Clear()
-        For Each item In _listV(ListViewBobot.SelectedItems.Item(0).Index).ListR
+        For Each item In CType(ListViewBobot.SelectedItems.Item(0).Tag, V).ListR
           ChartForm.ChartR.Series.Item(0).Points.AddXY(item.IndextName, item.Result)
         Next
-        ChartForm.TxtFormula.Text = _listV(ListViewBobot.SelectedItems.Item(0).Index).Formula
+        ChartForm.TxtFormula.Text = CType(ListViewBobot.SelectedItems.Item(0).Tag, V).Formula
         ChartForm.ShowDialog()
       Else
         MessageBox.Show("Please execute calculation proses first !", "Warning", MessageBoxButtons.OK,
