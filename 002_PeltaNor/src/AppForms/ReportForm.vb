@@ -58,6 +58,7 @@ Public Class ReportForm
             CmdFilter.Text = "Filter"
             PanelFilter.Visible = False
             FilterReport(True)
+            RefreshReport(IO.Path.GetFileNameWithoutExtension(AppReport.LocalReport.ReportPath))
         Else
             CmdFilter.Text = "Reset"
             PanelFilter.Visible = True
@@ -70,7 +71,7 @@ Public Class ReportForm
 
     Private Sub FilterReport(Optional isReset As Boolean = False)
         ' Cleared before anything else, so conditions never pile up across previews. On reset, the
-        ' list is left empty, and the next RefreshReport builds an unfiltered query.
+        ' list is left empty, and CmdFilter_Click then shows the report unfiltered.
         _listFilter.Clear()
         AppModule.MySqlHelper.ErrProvider.Clear()
 
