@@ -27,7 +27,10 @@ case "${1:-}" in
     data=$(mktemp -d)
     trap 'mariadb-admin -h127.0.0.1 -uroot shutdown 2>/dev/null || true; rm -rf "$data"' EXIT
     start_db "$data"
-    xvfb-run -a dotnet test PeltaNor.slnx
+    status=0
+    timeout 1800 xvfb-run -a dotnet test PeltaNor.slnx | tee "$data/test.log" || status=$?
+    sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\).*/\2 passed, \1 failed/p' "$data/test.log"
+    exit "$status"
     ;;
   start)
     if ! sql -e 'SELECT 1' >/dev/null 2>&1; then mkdir -p .data && start_db "$PWD/.data"
