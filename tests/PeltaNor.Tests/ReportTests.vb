@@ -17,8 +17,10 @@ Public Class ReportTests
                    Assert.Equal(2, Shown(form).Count)
                    Assert.StartsWith("CL-000 Budi", Shown(form)(0))
                    main.MenuReportCalculation.PerformClick()
+                   form = Child(Of ReportForm)()
                    Assert.Equal({"HS-000 CL-000 Budi PR-001 Taman Sari RT-001 V1 3.5", "HS-001 CL-001 Sari PR-000 Griya Asri RT-000 V1 3.4"}, Shown(form))
                    main.MenuReportHause.PerformClick()
+                   form = Child(Of ReportForm)()
                    Assert.Equal(3, Shown(form).Count)
 
                    form.CmdFilter.PerformClick()
@@ -35,7 +37,13 @@ Public Class ReportTests
                    Assert.Equal("Filter", form.CmdFilter.Text)
                    Assert.Equal(3, Shown(form).Count)
 
+                   form.CmdFilter.PerformClick()
+                   form.TxtFrom.Text = "PR-002"
+                   form.TxtTo.Text = "PR-002"
+                   form.CmdPreview.PerformClick()
                    main.MenuReportCalculation.PerformClick()
+                   form = Child(Of ReportForm)()
+                   Assert.Equal(2, Shown(form).Count)
                    form.CmdFilter.PerformClick()
                    form.TxtFrom.Text = "CL-001"
                    form.TxtTo.Text = "CL-009"

@@ -71,7 +71,12 @@ Public Class MainForm
         OpenReport("ReportCalculation")
     End Sub
 
+    ''' <summary>
+    ''' Each report opens in a new ReportForm, so that an ID range filtered in one report is not applied to
+    ''' another report's table.
+    ''' </summary>
     Private Sub OpenReport(reportName As String)
+        ReportForm.Close()
         AppHelper.OpenChildForm(Me, ReportForm)
         ReportForm.RefreshReport(reportName)
     End Sub
