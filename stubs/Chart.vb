@@ -4,13 +4,10 @@
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum ChartColorPalette
-        None
         Pastel
     End Enum
 
     Public Enum LightStyle
-        None
-        Simplistic
         Realistic
     End Enum
 

@@ -11,7 +11,6 @@ Namespace Microsoft.Reporting.WinForms
 
     Public Enum ZoomMode
         FullPage
-        PageWidth
         Percent
     End Enum
 
