@@ -42,10 +42,10 @@ Friend Module App
         form.CmdLogin.PerformClick()
     End Sub
 
-    ''' <summary>Fills the buyer's fields in CustomerForm; the age follows the birth date.</summary>
+    ''' <summary>Fills the buyer's fields in CustomerForm, the gender picked from its list; the age follows the birth date.</summary>
     Public Sub FillCustomer(form As CustomerForm, name As String, birthDate As Date)
         form.txtnama.Text = name
-        form.cbojekel.Text = "Pria"
+        form.cbojekel.SelectedIndex = 0
         form.txttempatlahir.Text = "Medan"
         form.tanggal.Value = birthDate
         form.txtalamat.Text = "Jl. Merdeka 1"

@@ -28,6 +28,9 @@ Public Class CustomerTests
                    form.cmdtambah.PerformClick()
                    Assert.Equal("CL-001", form.txtidcalpem.Text)
                    Assert.Equal("", form.txtnama.Text)
+                   FillCustomer(form, "Sari", New Date(1985, 7, 20))
+                   form.cmdsimpan.PerformClick()
+                   Assert.Equal(1, Count("calon_pembeli WHERE idcalonpembeli = 'CL-001' AND jekel = 'Pria'"))
                End Sub)
     End Sub
 

@@ -8,7 +8,7 @@ Public Class KriteriaTests
     Private Shared Sub SaveCriterion(form As KriteriaForm, name As String, w As Integer, benefit As Boolean)
         form.Button1.PerformClick()
         form.TxtKriteria.Text = name
-        form.TxtW.Value = w
+        form.TxtW.Text = CStr(w)
         If benefit Then form.OptBenefit.Checked = True Else form.OptCost.Checked = True
         form.Button2.PerformClick()
     End Sub

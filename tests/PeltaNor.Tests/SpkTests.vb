@@ -58,6 +58,12 @@ Public Class SpkTests
                    Assert.Equal({"Mahal", "Besar"}, Boxes(form).Select(Function(b) b.CmbSub.Text))
                    Ui.Click(form.PictureBox1)
                    Assert.Equal(1, Count("rating WHERE nilai_rating = 3"))
+
+                   Ui.Click(Card(form, "PR-000").PicRumah)
+                   Boxes(form)(0).CmbSub.SelectedIndex = 2
+                   Boxes(form)(1).CmbSub.SelectedIndex = 1
+                   Ui.Click(form.PictureBox1)
+                   Assert.Equal(1, Count("spk WHERE idperum = 'PR-000' AND idsubkriteria = 'SK-003'"))
                End Sub)
     End Sub
 

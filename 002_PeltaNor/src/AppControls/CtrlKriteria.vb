@@ -28,6 +28,7 @@ Public Class CtrlKriteria
                 Me.CmbSub.Text = MySqlHelper.MyReader.GetString("subkriteria")
             Else
                 Me.CmbSub.Text = ""
+                Me.CmbSub.SelectedIndex = -1
             End If
             ' The shared reader must be closed before the next command on the same connection can
             ' run.

@@ -108,7 +108,7 @@ Public Class KriteriaForm
             fieldValues = New List(Of String)
             fieldValues.Add(TxtId.Text)
             fieldValues.Add(TxtKriteria.Text)
-            fieldValues.Add(TxtW.Value)
+            fieldValues.Add(TxtW.Text)
             ' Anything other than a checked Benefit, including neither option checked, is saved as
             ' Cost.
             If OptBenefit.Checked Then

@@ -186,6 +186,7 @@ Module AppHelper
         For Each child As Control In parrentControl.Controls
 
             If child.GetType Is GetType(TextBox) Or child.GetType Is GetType(ComboBox) Then child.Text = ""
+            If child.GetType Is GetType(ComboBox) Then CType(child, ComboBox).SelectedIndex = -1
 
             If child.GetType Is GetType(DateTimePicker) Then
 
