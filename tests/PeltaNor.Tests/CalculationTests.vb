@@ -4,7 +4,8 @@
 ''' PR-001 3.5, PR-002 2.75, so PR-001 ranks first.
 ''' </summary>
 Public Class CalculationTests
-    Private Shared Function OpenCalculation() As CalculationForm
+    ''' <summary>Opens Perhitungan for Budi from the list; beforeOpen is SQL run after the list is shown.</summary>
+    Private Shared Function OpenCalculation(Optional beforeOpen As String = Nothing) As CalculationForm
         Seed(withChoices:=True)
         StartAs("admin", AdminPassword, resetData:=False)
         Forms.MainForm.MenuPerhitungan.PerformClick()
@@ -12,12 +13,13 @@ Public Class CalculationTests
         list.CmbCari.SelectedIndex = 1
         list.TxtKunci.Text = "budi"
         list.ListViewSPK.Items(0).Selected = True
+        If beforeOpen IsNot Nothing Then Sql(beforeOpen)
         list.Button1.PerformClick()
         Return Child(Of CalculationForm)()
     End Function
 
-    Private Shared Function Rows(form As CalculationForm) As IEnumerable(Of String)
-        Return form.ListViewBobot.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    Private Shared Function Rows(list As ListView) As List(Of String)
+        Return list.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
     End Function
 
     <Fact>
@@ -25,12 +27,11 @@ Public Class CalculationTests
         Ui.Run(Sub()
                    Dim form = OpenCalculation()
                    Assert.Equal("CL-000", Forms.MainForm.CurrentUserId)
-                   Assert.Equal({"PR-000 Griya Asri Murah Kecil", "PR-001 Taman Sari Sedang Besar", "PR-002 Bukit Indah Mahal Besar"},
-                                form.ListViewPerumahan.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))))
-                   Assert.Equal({"PR-000 Griya Asri 1 1", "PR-001 Taman Sari 2 5", "PR-002 Bukit Indah 4 5"}, Rows(form))
+                   Assert.Equal({"PR-000 Griya Asri Murah Kecil", "PR-001 Taman Sari Sedang Besar", "PR-002 Bukit Indah Mahal Besar"}, Rows(form.ListViewPerumahan))
+                   Assert.Equal({"PR-000 Griya Asri 1 1", "PR-001 Taman Sari 2 5", "PR-002 Bukit Indah 4 5"}, Rows(form.ListViewBobot))
 
                    form.Button5.PerformClick()
-                   Assert.Equal({"PR-001 Taman Sari 2 5 3.5", "PR-000 Griya Asri 1 1 3.4", "PR-002 Bukit Indah 4 5 2.75"}, Rows(form))
+                   Assert.Equal({"PR-001 Taman Sari 2 5 3.5", "PR-000 Griya Asri 1 1 3.4", "PR-002 Bukit Indah 4 5 2.75"}, Rows(form.ListViewBobot))
                    Assert.Equal(Color.LightGreen, form.ListViewBobot.Items(0).BackColor)
                End Sub)
     End Sub
@@ -63,6 +64,21 @@ Public Class CalculationTests
                    Next
                    form.CmdSave.PerformClick()
                    Assert.Equal(3, Count("hasil"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingChoiceKeepsTheColumnsAndNoEstatesCalculateNothing()
+        Ui.Run(Sub()
+                   Dim form = OpenCalculation("DELETE FROM spk WHERE idspk = 'SP-000'")
+                   Assert.Equal("PR-000 Griya Asri  Kecil", Rows(form.ListViewPerumahan)(0))
+                   Assert.Equal("PR-000 Griya Asri  1", Rows(form.ListViewBobot)(0))
+
+                   form = OpenCalculation("DELETE FROM spk WHERE idcalonpembeli = 'CL-000'")
+                   form.Button5.PerformClick()
+                   form.CmdSave.PerformClick()
+                   Assert.Equal({"Please execute calculation proses first !"}, Ui.Messages)
+                   Assert.Equal(0, Count("hasil"))
                End Sub)
     End Sub
 End Class

@@ -42,6 +42,11 @@ Public Class KriteriaTests
                    form.ListKriteria.Items(0).Selected = True
                    Assert.Equal("SK-001 K-000 Harga", AddSub(form, "Murah", 1))
                    Assert.Equal("SK-002 K-000 Harga", AddSub(form, "Mahal", 3))
+                   form.TxtKriteria.Text = ""
+                   form.Button2.PerformClick()
+                   Assert.Equal("Data incomplete, Please check youre input field !", Ui.Messages.Last())
+                   Assert.Equal({"SK-001 Murah 1", "SK-002 Mahal 3"}, SubRows(form))
+                   form.TxtKriteria.Text = "Harga"
                    form.Button2.PerformClick()
                    Assert.Equal(2, Count("sub_kriteria WHERE idkriteria = 'K-000'"))
                    Assert.Equal(1, Count("sub_kriteria WHERE idsubkriteria = 'SK-002' AND subkriteria = 'Mahal' AND bobot = 3"))

@@ -68,8 +68,9 @@ Public Class PerumahanTests
                    Assert.Equal({"PR-001"}, form.ListView1.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
 
                    form.ListView1.Items(0).Selected = True
+                   Ui.Messages.Clear()
                    form.cmdhapus.PerformClick()
-                   Assert.Equal("Delete selected data ?", Ui.Messages.Last())
+                   Assert.Equal({"Delete selected data ?", "Proses Succesfull !"}, Ui.Messages)
                    Assert.Equal(0, Count("perumahan WHERE idperum = 'PR-001'"))
                    Assert.Equal(1, Count("perumahan"))
                End Sub)

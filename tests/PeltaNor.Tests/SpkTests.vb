@@ -35,6 +35,11 @@ Public Class SpkTests
                    Assert.Equal({"Data incomplete, Please check youre input field !"}, Ui.Messages)
                    Assert.All(Boxes(form), Sub(b) Assert.NotEmpty(MySqlHelper.ErrProvider.GetError(b.CmbSub)))
                    Assert.Equal(0, Count("spk"))
+                   Boxes(form)(0).CmbSub.Text = "Sedang"
+                   Boxes(form)(1).CmbSub.Text = "Luas sekali"
+                   Ui.Click(form.PictureBox1)
+                   Assert.Equal("Data incomplete, Please check youre input field !", Ui.Messages.Last())
+                   Assert.Equal(0, Count("spk"))
 
                    Boxes(form)(0).CmbSub.Text = "Sedang"
                    Boxes(form)(1).CmbSub.Text = "Besar"

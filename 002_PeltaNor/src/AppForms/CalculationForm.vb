@@ -239,8 +239,8 @@ Public Class CalculationForm
         ComSql.Parameters.AddWithValue("@idperum", ListViewPerumahan.Items(i).SubItems(0).Text)
         ComSql.Parameters.AddWithValue("@idcalonpembeli", MainForm.CurrentUserId)
         MyReader = ComSql.ExecuteReader()
-        ' Only the first matching row is used. When none matches, nothing is added for that
-        ' criterion.
+        ' Only the first matching row is used. When none matches, an empty cell keeps the later
+        ' criteria under their own columns.
         MyReader.Read()
         If MyReader.HasRows Then
           If ListViewPerumahan.Items(i).SubItems.Count > j Then
@@ -252,6 +252,9 @@ Public Class CalculationForm
             ListViewPerumahan.Items(i).SubItems.Add(MyReader.GetString("subkriteria"))
             ListViewBobot.Items(i).SubItems.Add(MyReader.GetInt32("bobot"))
           End If
+        ElseIf ListViewPerumahan.Items(i).SubItems.Count <= j Then
+          ListViewPerumahan.Items(i).SubItems.Add("")
+          ListViewBobot.Items(i).SubItems.Add("")
         End If
         MyReader.Close()
       Next
@@ -261,7 +264,7 @@ Public Class CalculationForm
   Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
     CalculateResult()
     SortResult()
-    ListViewBobot.Items.Item(0).BackColor = Color.LightGreen
+    If ListViewBobot.Items.Count > 0 Then ListViewBobot.Items.Item(0).BackColor = Color.LightGreen
   End Sub
 
   Private Sub ListViewBobot_DoubleClick(sender As Object, e As EventArgs) Handles ListViewBobot.DoubleClick
@@ -288,8 +291,9 @@ Public Class CalculationForm
   End Sub
 
   Private Sub CmdSave_Click(sender As Object, e As EventArgs) Handles CmdSave.Click
-    ' Only a row that has been calculated has the Hasil subitem, giving N + 3 subitems.
-    If ListViewBobot.Items(0).SubItems.Count <> _listKriteria.Count + 3 Then
+    ' Only a row that has been calculated has the Hasil subitem, giving N + 3 subitems. With no
+    ' estates there is nothing to save.
+    If ListViewBobot.Items.Count = 0 OrElse ListViewBobot.Items(0).SubItems.Count <> _listKriteria.Count + 3 Then
       MessageBox.Show("Please execute calculation proses first !", "Warning !", MessageBoxButtons.OK,
                       MessageBoxIcon.Information)
       Return

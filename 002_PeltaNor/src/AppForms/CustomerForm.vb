@@ -170,12 +170,12 @@ Public Class CustomerForm
 
     Private Sub SetUmur()
         If Not String.IsNullOrEmpty(tanggal.Text) Then
-            ' Counts calendar years only, so someone born December 2000 gets 17 throughout 2017,
-            ' even before their birthday.
+            ' Counts whole years, so someone born December 2000 is 16 in 2017 until their birthday.
             Dim age As Integer = Now.Year - tanggal.Value.Year
-            ' TxtUsia keeps the default NumericUpDown range of 0 to 100, and a value outside that
-            ' range throws.
-            TxtUsia.Value = age
+            If tanggal.Value.Date > Now.Date.AddYears(-age) Then age -= 1
+            ' TxtUsia keeps the default NumericUpDown range of 0 to 100, so a birth date in the
+            ' future or more than 100 years back is held to that range.
+            TxtUsia.Value = Math.Max(TxtUsia.Minimum, Math.Min(TxtUsia.Maximum, age))
         End If
     End Sub
 

@@ -67,7 +67,6 @@ Public Class KriteriaForm
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         SaveKriteria()
         FillKriteria()
-        ListSub.Items.Clear()
     End Sub
 
     Private Sub SaveSubKriteria()
@@ -123,6 +122,8 @@ Public Class KriteriaForm
             ' Runs only after the criterion row itself is saved. Every listed sub row is stored
             ' under the current TxtId.
             SaveSubKriteria()
+            ' Only a saved list is cleared; a refused save keeps the rows not yet stored.
+            ListSub.Items.Clear()
         Else
             AppHelper.InCompleteWarning()
         End If

@@ -154,10 +154,9 @@ Public Class SpkForm
         MySqlHelper.MyReader = MySqlHelper.ComSql.ExecuteReader(CommandBehavior.SingleResult)
         While MySqlHelper.MyReader.Read
             Dim data As Byte() = CType(MySqlHelper.MyReader("foto_perum"), Byte())
-            Dim image As Image
-            Using mem As New MemoryStream(data)
-                image = Image.FromStream(mem)
-            End Using
+            ' The stream is left open because an Image made by FromStream needs its stream while
+            ' it is in use.
+            Dim image As Image = Image.FromStream(New MemoryStream(data))
 
             _galeryFoto.Add(image)
         End While
@@ -252,9 +251,10 @@ Public Class SpkForm
                 Cast(Of Object).
                 Select(Function(ctrl) CType(ctrl, Control)).
                 Select(Function(ctrl) CType(ctrl, CtrlKriteria)).
-                Where(Function(item1) String.IsNullOrEmpty(item1.CmbSub.Text))
+                Where(Function(item1) item1.CmbSub.FindStringExact(item1.CmbSub.Text) < 0)
 
-            ' Every empty combo is flagged, not only the first.
+            ' Every combo that is empty or holds no sub-criterion of its own list is flagged, not
+            ' only the first; CtrlKriteria.GetCurrentSubId finds no id for such a text.
             MySqlHelper.ErrProvider.SetError(item.CmbSub, item.NamaKriteria.Text & " Required")
             countError += 1
         Next

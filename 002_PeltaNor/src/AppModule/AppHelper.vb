@@ -211,6 +211,10 @@ Module AppHelper
 
             If child.GetType Is GetType(FlowLayoutPanel) Then
                 Dim panel As FlowLayoutPanel = child
+                ' Removed controls are disposed, or their window handles stay alive.
+                For Each item As Control In panel.Controls.Cast(Of Control)().ToList()
+                    item.Dispose()
+                Next
                 panel.Controls.Clear()
             End If
         Next

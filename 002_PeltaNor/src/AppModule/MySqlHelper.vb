@@ -96,17 +96,20 @@ Module MySqlHelper
         MyReader = ComSql.ExecuteReader(CommandBehavior.SingleResult)
         listViewName.Items.Clear()
 
-        While MyReader.Read() = True
-            ' The first field becomes the item text and the rest become subitems in list order.
-            ' daftarField needs at least one entry.
-            Dim ListViewList = listViewName.Items.Add(MyReader(daftarField.Item(0)))
+        ' The reader is closed even when a field fails to load, so the shared connection stays usable.
+        Try
+            While MyReader.Read() = True
+                ' The first field becomes the item text and the rest become subitems in list order.
+                ' daftarField needs at least one entry.
+                Dim ListViewList = listViewName.Items.Add(MyReader(daftarField.Item(0)))
 
-            For index = 1 To daftarField.Count - 1
-                ListViewList.subitems.Add(MyReader(daftarField.Item(index)))
-            Next
-        End While
-
-        MyReader.Close()
+                For index = 1 To daftarField.Count - 1
+                    ListViewList.subitems.Add(MyReader(daftarField.Item(index)))
+                Next
+            End While
+        Finally
+            MyReader.Close()
+        End Try
     End Sub
 
     Public Sub SaveToDatabase(ByVal tableName As String, ByVal fieldKey As String, ByVal currentId As String, ByVal fieldList As List(Of String), ByVal valueList As List(Of String), Optional ByVal showMessage As Boolean = True)
@@ -177,10 +180,10 @@ Module MySqlHelper
 
         If showWarning = True Then
             If MessageBox.Show("Delete selected data ?", "Confirmation", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                DbTransaction(cmdDelete, False, "Proses Succesfull !")
+                DbTransaction(cmdDelete, showMessage, "Proses Succesfull !")
             End If
         Else
-            DbTransaction(cmdDelete, False, "Proses Succesfull !")
+            DbTransaction(cmdDelete, showMessage, "Proses Succesfull !")
         End If
 
     End Sub
@@ -193,7 +196,7 @@ Module MySqlHelper
                     sqlCmd.ExecuteNonQuery()
                     sqlTransaction.Commit()
                     If showMessage = True Then
-                        MessageBox.Show("Data berhasil di hapus !", "Information !", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        MessageBox.Show(succesMessage, "Information !", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
                 Catch ex As MySqlException
                     sqlTransaction.Rollback()
@@ -212,7 +215,7 @@ Module MySqlHelper
                 cmd.ExecuteNonQuery()
                 sqlTransaction.Commit()
                 If showMessage = True Then
-                    MessageBox.Show("Data berhasil di hapus !", "Information !", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    MessageBox.Show(succesMessage, "Information !", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
             Catch ex As MySqlException
                 sqlTransaction.Rollback()
@@ -250,9 +253,8 @@ Module MySqlHelper
             ' A NULL image column clears the picture box instead of loading one.
             If IsDBNull(MyReader(fieldName)) = False Then
                 Dim img() As Byte = MyReader(fieldName)
-                Using ms As New IO.MemoryStream(img)
-                    pictureBox.Image = Image.FromStream(ms)
-                End Using
+                ' The stream stays open: an Image made by FromStream needs it while it is in use.
+                pictureBox.Image = Image.FromStream(New IO.MemoryStream(img))
             Else
                 pictureBox.Image = Nothing
             End If
@@ -267,9 +269,7 @@ Module MySqlHelper
         MyReader.Read()
         If IsDBNull(MyReader(imageField)) = False Then
             Dim img() As Byte = MyReader(imageField)
-            Using ms As New IO.MemoryStream(img)
-                pictureBox.Image = Image.FromStream(ms)
-            End Using
+            pictureBox.Image = Image.FromStream(New IO.MemoryStream(img))
         Else
             pictureBox.Image = Nothing
         End If
@@ -278,16 +278,16 @@ Module MySqlHelper
 
     ''' <summary>
     ''' The default field name means the query is expected to alias its image column as "result".
+    ''' No row or a NULL image gives Nothing.
     ''' </summary>
     Public Function GetImageFromDatabase(ByVal query As String, Optional ByVal fieldName As String = "result") As Image
         Using cmd As New MySqlCommand(query, Conn)
             MyReader = cmd.ExecuteReader
-            MyReader.Read()
-            Dim img() As Byte = MyReader(fieldName)
+            Dim img() As Byte = Nothing
+            If MyReader.Read() AndAlso Not IsDBNull(MyReader(fieldName)) Then img = MyReader(fieldName)
             MyReader.Close()
-            Using ms As New IO.MemoryStream(img)
-                Return Image.FromStream(ms)
-            End Using
+            If img Is Nothing Then Return Nothing
+            Return Image.FromStream(New IO.MemoryStream(img))
         End Using
     End Function
 End Module
