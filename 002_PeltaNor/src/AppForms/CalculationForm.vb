@@ -25,7 +25,7 @@ Public Class CalculationForm
     End Using
   End Function
 
-  Private Sub SpkForm_Load(sender As Object, e As EventArgs) Handles Me.Load
+  Private Sub CalculationForm_Load(sender As Object, e As EventArgs) Handles Me.Load
     ' This must run first because it loads _listKriteria and adds the criterion columns whose
     ' names FillSubKriteria reads.
     SetColumnKriteria()
