@@ -25,7 +25,7 @@ Namespace AppClass
     Public Class SubKriteria
         Public IdSubkriteria As String
         Public IdKriteria As String
-        Public c As String
+        Public NamaSubKriteria As String
         Public Bobot As Integer
     End Class
 

@@ -95,10 +95,10 @@ Public Class SpkForm
         For Each kriteria As Kriteria In _listKriteria
             Dim ctrlkrit As New CtrlKriteria
             ctrlkrit.NamaKriteria.Text = kriteria.NamaKriteria
-            For Each sub2 As SubKriteria In kriteria.SubKriteria
+            For Each subKriteria As SubKriteria In kriteria.SubKriteria
                 ' Items go in SubKriteria order, so a combo index matches the same position in
                 ' kriteria.SubKriteria.
-                ctrlkrit.CmbSub.Items.Add(sub2.c)
+                ctrlkrit.CmbSub.Items.Add(subKriteria.NamaSubKriteria)
             Next
             FlowKriteria.Controls.Add(ctrlkrit)
         Next
@@ -128,14 +128,14 @@ Public Class SpkForm
 
             MySqlHelper.MyReader = MySqlHelper.ComSql.ExecuteReader(CommandBehavior.SingleResult)
             While MySqlHelper.MyReader.Read
-                Dim sub2k As New SubKriteria
+                Dim subKriteria As New SubKriteria
                 ' GetString and GetInt32 throw on NULL, unlike the ToString reads above.
-                sub2k.IdKriteria = MySqlHelper.MyReader.GetString("idkriteria")
-                sub2k.IdSubkriteria = MySqlHelper.MyReader.GetString("idsubkriteria")
-                sub2k.c = MySqlHelper.MyReader.GetString("subkriteria")
-                sub2k.Bobot = MySqlHelper.MyReader.GetInt32("bobot")
+                subKriteria.IdKriteria = MySqlHelper.MyReader.GetString("idkriteria")
+                subKriteria.IdSubkriteria = MySqlHelper.MyReader.GetString("idsubkriteria")
+                subKriteria.NamaSubKriteria = MySqlHelper.MyReader.GetString("subkriteria")
+                subKriteria.Bobot = MySqlHelper.MyReader.GetInt32("bobot")
 
-                kriteria.SubKriteria.Add(sub2k)
+                kriteria.SubKriteria.Add(subKriteria)
             End While
 
             MySqlHelper.MyReader.Close()
