@@ -45,9 +45,8 @@ Public Class CtrlRumah
     Public Sub SetSpkSub()
         ' Every control in FlowKriteria is cast to CtrlKriteria, so any other control type placed
         ' there throws.
-        For Each ctl As Control In SpkForm.FlowKriteria.Controls
-            Dim ctr = CType(ctl, AppControls.CtrlKriteria)
-            ctr.SetCurretSpk(SpkForm.GroupBoxPreview.Text)
+        For Each ctrl As CtrlKriteria In SpkForm.FlowKriteria.Controls
+            ctrl.SetCurretSpk(SpkForm.GroupBoxPreview.Text)
         Next
     End Sub
 End Class

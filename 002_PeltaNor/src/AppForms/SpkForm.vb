@@ -248,10 +248,8 @@ Public Class SpkForm
 
         ' Every control in FlowKriteria must be a CtrlKriteria, or the cast throws.
         For Each item As CtrlKriteria In FlowKriteria.Controls.
-                Cast(Of Object).
-                Select(Function(ctrl) CType(ctrl, Control)).
-                Select(Function(ctrl) CType(ctrl, CtrlKriteria)).
-                Where(Function(item1) item1.CmbSub.FindStringExact(item1.CmbSub.Text) < 0)
+                Cast(Of CtrlKriteria).
+                Where(Function(ctrl) ctrl.CmbSub.FindStringExact(ctrl.CmbSub.Text) < 0)
 
             ' Every combo that is empty or holds no sub-criterion of its own list is flagged, not
             ' only the first; CtrlKriteria.GetCurrentSubId finds no id for such a text.
