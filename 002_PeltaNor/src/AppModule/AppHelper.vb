@@ -31,9 +31,9 @@ Module AppHelper
         aes.Key = hashKey
         aes.Mode = CipherMode.ECB
 
-        Dim DESEncrypter As ICryptoTransform = aes.CreateEncryptor
+        Dim encryptor As ICryptoTransform = aes.CreateEncryptor
         Dim Buffer As Byte() = ASCIIEncoding.ASCII.GetBytes(input)
-        encrypted = Convert.ToBase64String(DESEncrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+        encrypted = Convert.ToBase64String(encryptor.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Return encrypted
     End Function
 
@@ -52,9 +52,9 @@ Module AppHelper
         aes.Key = hashKey
         aes.Mode = CipherMode.ECB
 
-        Dim DESDecrypter As ICryptoTransform = aes.CreateDecryptor
+        Dim decryptor As ICryptoTransform = aes.CreateDecryptor
         Dim Buffer As Byte() = Convert.FromBase64String(input)
-        decrypted = ASCIIEncoding.ASCII.GetString(DESDecrypter.TransformFinalBlock(Buffer, 0, Buffer.Length))
+        decrypted = ASCIIEncoding.ASCII.GetString(decryptor.TransformFinalBlock(Buffer, 0, Buffer.Length))
         Return decrypted
     End Function
 
