@@ -61,8 +61,8 @@ Public Class CalculationForm
         enumerableElements.Clear()
         ' Every row needs an integer in every criterion column, or Integer.Parse throws. After
         ' sorting, the column minimum is at index 0 and the maximum is at the end.
-        enumerableElements.AddRange(From item As Object In ListViewBobot.Items
-                                    Select Integer.Parse(CType(item, ListViewItem).SubItems(i).Text))
+        enumerableElements.AddRange(From item As ListViewItem In ListViewBobot.Items
+                                    Select Integer.Parse(item.SubItems(i).Text))
         enumerableElements.Sort()
 
 
@@ -196,7 +196,7 @@ Public Class CalculationForm
 						WHERE
 							spk.idcalonpembeli = @idcalonpembeli;
 					  </sql>
-    Dim query = queryXml.Value.ToString
+    Dim query = queryXml.Value
 
     Dim sqlCommand As New MySqlCommand(query, Conn)
     sqlCommand.Parameters.AddWithValue("@idcalonpembeli", MainForm.CurrentUserId)
@@ -230,7 +230,7 @@ Public Class CalculationForm
 							AND spk.idperum = @idperum 
 							AND spk.idcalonpembeli = @idcalonpembeli
 					  </sql>
-    Dim query = queryXml.Value.ToString
+    Dim query = queryXml.Value
     For i = 0 To ListViewPerumahan.Items.Count - 1
       For j = 2 To _listKriteria.Count + 1
         ComSql.CommandText = query

@@ -21,7 +21,7 @@ Public Class SpkListForm
 							INNER JOIN perumahan ON spk.idperum = perumahan.idperum
 							INNER JOIN calon_pembeli ON spk.idcalonpembeli = calon_pembeli.idcalonpembeli
 						</sql>
-        Dim query = sql.Value.ToString
+        Dim query = sql.Value
         Dim listField As New List(Of String)
         listField.Add("idperum")
         listField.Add("namaperum")
@@ -61,7 +61,7 @@ Public Class SpkListForm
 							DELETE FROM spk WHERE idcalonpembeli = @idcalonpembeli 
 							AND idperum = @idperum
 						</sql>
-                Dim query = nQuery.Value.ToString
+                Dim query = nQuery.Value
                 Using perintah As New MySql.Data.MySqlClient.MySqlCommand(query, MySqlHelper.Conn)
                     perintah.Parameters.AddWithValue("@idcalonpembeli", ListViewSPK.SelectedItems(0).SubItems(2).Text)
                     perintah.Parameters.AddWithValue("@idperum", ListViewSPK.SelectedItems(0).SubItems(0).Text)
