@@ -50,7 +50,7 @@ Public Class CalculationForm
     _listV.Clear()
     Dim indexV = 0 'Loop melalui V di ListV (ada 4 V)
     For iteration As Integer = 0 To ListViewBobot.Items.Count - 1 'Loop melalui elemen2 pada listviewbobot (ada 6 Perumahan)
-      Dim enumerableElements As List(Of Integer) = New List(Of Integer) 'Untuk menyimpan hasil pengurutan titem
+      Dim columnValues As List(Of Integer) = New List(Of Integer) 'Untuk menyimpan hasil pengurutan titem
       Dim createV As V = New V
       Dim indexRi = 0
       Dim rStr As String = String.Empty
@@ -58,12 +58,12 @@ Public Class CalculationForm
       ' Columns 0 and 1 hold the ID and name, and the last column is Hasil, so this loop covers
       ' only the criterion columns. With 4 criteria there are 7 columns and i runs from 2 to 5.
       For i = 2 To ListViewBobot.Columns.Count - 2
-        enumerableElements.Clear()
+        columnValues.Clear()
         ' Every row needs an integer in every criterion column, or Integer.Parse throws. After
         ' sorting, the column minimum is at index 0 and the maximum is at the end.
-        enumerableElements.AddRange(From item As ListViewItem In ListViewBobot.Items
-                                    Select Integer.Parse(item.SubItems(i).Text))
-        enumerableElements.Sort()
+        columnValues.AddRange(From item As ListViewItem In ListViewBobot.Items
+                              Select Integer.Parse(item.SubItems(i).Text))
+        columnValues.Sort()
 
 
         indexRi += 1
@@ -71,8 +71,8 @@ Public Class CalculationForm
         Dim benefitCost As String
         createR.IndextName = "R" & indexRi
         createR.IsBenefit = IsBenefit(ListViewBobot.Columns(i).Text)
-        createR.MinValue = enumerableElements(0)
-        createR.MaxValue = enumerableElements(enumerableElements.Count - 1)
+        createR.MinValue = columnValues(0)
+        createR.MaxValue = columnValues(columnValues.Count - 1)
 
         ' A benefit criterion divides by the column maximum, and a cost criterion divides the
         ' column minimum by the value. Both results fall in 0..1 for positive ratings. For values

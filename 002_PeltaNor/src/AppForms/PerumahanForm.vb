@@ -10,19 +10,19 @@ Public Class PerumahanForm
     Public TempImageCount As Integer = 0
 
     Private Sub FillPerumahan(Optional ByVal isSearch As Boolean = False)
-        Dim sListSearchBy As New List(Of String)
+        Dim sListField As New List(Of String)
         Dim sSearchKey As New List(Of String)
-        sListSearchBy.Add("idperum")
-        sListSearchBy.Add("namaperum")
-        sListSearchBy.Add("lokasi")
-        sListSearchBy.Add("jenis_perum")
-        sListSearchBy.Add("tipe_rumah")
+        sListField.Add("idperum")
+        sListField.Add("namaperum")
+        sListField.Add("lokasi")
+        sListField.Add("jenis_perum")
+        sListField.Add("tipe_rumah")
 
         ' Order must match ComboBox1's items: ID first, then name.
         sSearchKey.Add("idperum")
         sSearchKey.Add("namaperum")
 
-        AppModule.MySqlHelper.FillListView(ListView1, "SELECT * FROM perumahan", sListSearchBy, isSearch, sSearchKey, ComboBox1, txtkunci.Text)
+        AppModule.MySqlHelper.FillListView(ListView1, "SELECT * FROM perumahan", sListField, isSearch, sSearchKey, ComboBox1, txtkunci.Text)
 
     End Sub
 

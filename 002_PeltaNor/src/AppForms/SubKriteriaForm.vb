@@ -12,26 +12,26 @@ Public Class SubKriteriaForm
     End Sub
     Private Sub AddSubKriteria()
         If AppModule.AppHelper.CheckTextInput(Me.GroupBox1) Then
-            Dim b As Boolean
+            Dim isFound As Boolean
             ' Rows match on first-column text; only the first match is updated, in the order id,
             ' name, weight.
             For Each itm As ListViewItem In KriteriaForm.ListSub.Items
                 If itm.Text = Me.txtidsubkriteria.Text Then
                     itm.SubItems(1).Text = Me.txtsubkriteria.Text
                     itm.SubItems(2).Text = Me.TxtBobot.Text
-                    b = True
+                    isFound = True
                     Exit For
                 Else
-                    b = False
+                    isFound = False
                 End If
             Next
-            ' b starts False, so an empty list or no match adds a new row.
-            If Not b Then
-                Dim la As ListViewItem
-                la = KriteriaForm.ListSub.Items.Add(Me.txtidsubkriteria.Text)
-                la.SubItems.Add(Me.txtsubkriteria.Text)
-                la.SubItems.Add(Me.TxtBobot.Text)
-                la = Nothing
+            ' isFound starts False, so an empty list or no match adds a new row.
+            If Not isFound Then
+                Dim newItem As ListViewItem
+                newItem = KriteriaForm.ListSub.Items.Add(Me.txtidsubkriteria.Text)
+                newItem.SubItems.Add(Me.txtsubkriteria.Text)
+                newItem.SubItems.Add(Me.TxtBobot.Text)
+                newItem = Nothing
             End If
             ' This runs on both update and add, so it counts confirmations, not new rows.
             KriteriaForm.TempSubCount += 1
