@@ -74,8 +74,7 @@ Public Class CtrlKriteria
         MySqlHelper.ComSql.Parameters.AddWithValue("@idperum", perumId)
         MySqlHelper.ComSql.Parameters.AddWithValue("@idcalonpembeli", idCalonPembeli)
         MySqlHelper.ComSql.Parameters.AddWithValue("@idKriteria", idKriteria)
-        Dim rCount As Object = MySqlHelper.ComSql.ExecuteScalar()
-        Dim sCount As String = rCount.ToString()
+        Dim sCount As String = MySqlHelper.ComSql.ExecuteScalar().ToString()
         ' The count is compared as text; any count other than "0" counts as an existing row.
         If sCount = "0" Then
             Return False
@@ -90,8 +89,7 @@ Public Class CtrlKriteria
         MySqlHelper.ComSql.CommandText = "SELECT idsubkriteria FROM sub_kriteria WHERE subkriteria = @subkriteria"
         MySqlHelper.ComSql.Parameters.Clear()
         MySqlHelper.ComSql.Parameters.AddWithValue("@subkriteria", Me.CmbSub.Text)
-        Dim result As Object = MySqlHelper.ComSql.ExecuteScalar()
-        Return result.ToString()
+        Return MySqlHelper.ComSql.ExecuteScalar().ToString()
     End Function
 
     Public Function GetCurrentKriteriaId() As String
@@ -99,8 +97,7 @@ Public Class CtrlKriteria
         MySqlHelper.ComSql.CommandText = "SELECT idkriteria FROM kriteria WHERE namakriteria = @namakriteria"
         MySqlHelper.ComSql.Parameters.Clear()
         MySqlHelper.ComSql.Parameters.AddWithValue("@namakriteria", Me.NamaKriteria.Text)
-        Dim result As Object = MySqlHelper.ComSql.ExecuteScalar()
-        Return result.ToString()
+        Return MySqlHelper.ComSql.ExecuteScalar().ToString()
     End Function
 
     Public Function GetNextSpkCode() As String

@@ -156,9 +156,7 @@ Public Class SpkForm
             Dim data As Byte() = CType(MySqlHelper.MyReader("foto_perum"), Byte())
             ' The stream is left open because an Image made by FromStream needs its stream while
             ' it is in use.
-            Dim image As Image = Image.FromStream(New MemoryStream(data))
-
-            _galeryFoto.Add(image)
+            _galeryFoto.Add(Image.FromStream(New MemoryStream(data)))
         End While
         MySqlHelper.MyReader.Close()
 

@@ -65,8 +65,7 @@ Module AppHelper
                 If Not IsDBNull(reader("lastRecord")) Then
                     Dim lastRec As String = reader.GetString("lastRecord")
                     Dim t As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
-                    Dim newRecord As String = codeFormat + t.ToString(decimalFormal)
-                    controlToFill.Text = newRecord
+                    controlToFill.Text = codeFormat + t.ToString(decimalFormal)
                 Else
                     controlToFill.Text = codeFormat + 0.ToString(decimalFormal)
                 End If
@@ -85,8 +84,7 @@ Module AppHelper
                 If Not IsDBNull(reader("lastRecord")) Then
                     Dim lastRec As String = reader.GetString("lastRecord")
                     Dim t As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
-                    Dim newRecord As String = codeFormat + t.ToString(decimalFormal)
-                    codeString = newRecord
+                    codeString = codeFormat + t.ToString(decimalFormal)
                 Else
                     codeString = codeFormat + 0.ToString(decimalFormal)
                 End If
@@ -97,7 +95,6 @@ Module AppHelper
     End Function
 
     Function GetTempCode(ByVal currentTempItemsCount As Integer, ByVal table As String, ByVal field As String, ByVal codeFomat As String, Optional ByVal codeLength As Integer = 3) As String
-        Dim _code As String
         ComSql.CommandText = String.Format("SELECT MAX({0}) AS last FROM {1}", field, table)
         MyReader = ComSql.ExecuteReader(CommandBehavior.SingleRow)
         MyReader.Read()
@@ -109,8 +106,7 @@ Module AppHelper
 
         Dim arrayCode As String() = last.Split("-")
         Dim lastUrutan As Integer = Integer.Parse(arrayCode(1)) + currentTempItemsCount + 1
-        _code = codeFomat & lastUrutan.ToString("D" & codeLength)
-        Return _code
+        Return codeFomat & lastUrutan.ToString("D" & codeLength)
     End Function
 
     Public Sub FowardListViewValue(ByVal listViewName As ListView, ByVal listControl As List(Of Control))
