@@ -64,8 +64,8 @@ Module AppHelper
                 reader.Read()
                 If Not IsDBNull(reader("lastRecord")) Then
                     Dim lastRec As String = reader.GetString("lastRecord")
-                    Dim t As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
-                    controlToFill.Text = codeFormat + t.ToString(decimalFormal)
+                    Dim nextNumber As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
+                    controlToFill.Text = codeFormat + nextNumber.ToString(decimalFormal)
                 Else
                     controlToFill.Text = codeFormat + 0.ToString(decimalFormal)
                 End If
@@ -83,8 +83,8 @@ Module AppHelper
                 reader.Read()
                 If Not IsDBNull(reader("lastRecord")) Then
                     Dim lastRec As String = reader.GetString("lastRecord")
-                    Dim t As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
-                    codeString = codeFormat + t.ToString(decimalFormal)
+                    Dim nextNumber As Integer = Integer.Parse(lastRec.Split("-")(1)) + 1
+                    codeString = codeFormat + nextNumber.ToString(decimalFormal)
                 Else
                     codeString = codeFormat + 0.ToString(decimalFormal)
                 End If
