@@ -5,7 +5,7 @@
 #   start:   starts a MariaDB on 127.0.0.1:3306 with the schema where none runs, builds, runs PeltaNor.exe.
 set -euo pipefail
 cd "$(dirname "$0")"
-schema=002_PeltaNor/src/Database/perumahan.sql
+schema=PeltaNor/Database/perumahan.sql
 sql() { mariadb -h127.0.0.1 -P3306 -uroot "$@"; }
 
 # Starts a MariaDB server on 127.0.0.1:3306 with its data in $1 (made if new) and loads the schema
@@ -36,7 +36,7 @@ case "${1:-}" in
     if ! sql -e 'SELECT 1' >/dev/null 2>&1; then mkdir -p .data && start_db "$PWD/.data"
     else sql -e 'USE perumahan' 2>/dev/null || sql <"$schema"; fi
     dotnet build PeltaNor.slnx
-    cd 002_PeltaNor/src/bin/Debug/net48 && exec mono PeltaNor.exe
+    cd PeltaNor/bin/Debug/net48 && exec mono PeltaNor.exe
     ;;
   *) echo "use: bash run.sh install | test | start" >&2; exit 2 ;;
 esac
